@@ -1,5 +1,5 @@
 Public Class StartTests
-    Private Shared ReadOnly SampleIni As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FVC05.ini")
+    Private Shared ReadOnly SampleIni As String = BoardTests.SampleIni
 
     <Fact>
     Public Sub StartFillsTheChoicesAndSelectsTheFirst()
