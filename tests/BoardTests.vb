@@ -23,7 +23,13 @@ Public Class BoardTests
         Assert.Equal(1, h.Form.ComboBoxBinarize.SelectedIndex)
     End Sub
 
-    Friend Shared Function Levels(view As FVIL.Forms.CFviImageView) As Byte()
+    Private Shared Sub AssertFreeRunStopped(h As Harness)
+        Assert.Equal("Grab Continue", h.Form.ButtonGrabContinue.Text)
+        Assert.True(h.Form.ButtonGrabOne.Enabled)
+        Assert.False(h.Form.Timer1.Enabled)
+    End Sub
+
+    Private Shared Function Levels(view As FVIL.Forms.CFviImageView) As Byte()
         Return view.Image.Pixels.Distinct().OrderBy(Function(b) b).ToArray()
     End Function
 
@@ -78,9 +84,7 @@ Public Class BoardTests
             h.Wait(0.3)
             Assert.NotEqual(first, h.Form.CFviImageViewCH0.Image.Pixels)
             h.Form.ButtonGrabContinue.PerformClick()
-            Assert.Equal("Grab Continue", h.Form.ButtonGrabContinue.Text)
-            Assert.True(h.Form.ButtonGrabOne.Enabled)
-            Assert.False(h.Form.Timer1.Enabled)
+            AssertFreeRunStopped(h)
         End Using
     End Sub
 
@@ -91,9 +95,7 @@ Public Class BoardTests
             h.Board.Close()
             Harness.Pump(Function() h.Messages.Count > 0)
             Assert.Equal({"ErrorCode= " & ErrorCodes.NotOpen}, h.Messages)
-            Assert.Equal("Grab Continue", h.Form.ButtonGrabContinue.Text)
-            Assert.True(h.Form.ButtonGrabOne.Enabled)
-            Assert.False(h.Form.Timer1.Enabled)
+            AssertFreeRunStopped(h)
         End Using
     End Sub
 
@@ -148,8 +150,7 @@ Public Class BoardTests
             h.Form.ButtonGrabContinue.PerformClick()
             h.IniPath = OtherIni()
             h.Form.ButtonReLoadIni.PerformClick()
-            Assert.Equal("Grab Continue", h.Form.ButtonGrabContinue.Text)
-            Assert.False(h.Form.Timer1.Enabled)
+            AssertFreeRunStopped(h)
             AssertShowsOtherIni(h)
         End Using
     End Sub
