@@ -134,9 +134,9 @@ Public Class Form_FVC05_2CHSAMPLE
                 intErr = m_video.ErrorCode
                 MessageBox.Show("ErrorCode= " + intErr.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-        Else
-            ' Cancelling the ini dialog closes the whole form. This also happens on "ReLoad Ini
-            ' File", not only at startup.
+        ElseIf m_flgVideoOpened = False Then
+            ' Cancelling the ini dialog at startup closes the whole form; on "ReLoad Ini File" the
+            ' open video is kept.
             Me.Close()
         End If
     End Sub
@@ -247,7 +247,7 @@ Public Class Form_FVC05_2CHSAMPLE
         End Try
     End Sub
 
-    Private Sub ComboBoxTrigger_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTrigger.SelectedIndexChanged, ComboBoxTrigger.SelectedIndexChanged
+    Private Sub ComboBoxTrigger_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTrigger.SelectedIndexChanged
         Try
             If m_flgVideoOpened = True Then
                 m_video.Trigger = Me.ComboBoxTrigger.SelectedIndex
@@ -261,7 +261,7 @@ Public Class Form_FVC05_2CHSAMPLE
         End Try
     End Sub
 
-    Private Sub ExposureValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownExposure.ValueChanged, NumericUpDownExposure.ValueChanged
+    Private Sub ExposureValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownExposure.ValueChanged
         Try
             If m_flgVideoOpened = True Then
                 m_video.ExposureTime = NumericUpDownExposure.Value
@@ -311,9 +311,9 @@ Public Class Form_FVC05_2CHSAMPLE
                 Else
                     video_binarize.Mode = 1
                 End If
-                ' The same settings object is written to both channels, so changing the mode also
-                ' copies its current threshold to CH1.
+                ' The mode is written to both channels; each keeps its own threshold.
                 m_video.BinarizeCH0 = video_binarize
+                video_binarize.Threshold = m_video.BinarizeCH1.Threshold
                 m_video.BinarizeCH1 = video_binarize
                 '
                 If video_binarize.Mode <> 0 Then

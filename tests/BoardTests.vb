@@ -20,6 +20,7 @@ Public Class BoardTests
         Assert.Equal(-20D, h.Form.NumericUpDownOffsetCH1.Value)
         Assert.Equal(100D, h.Form.NumericUpDownThresholdCH0.Value)
         Assert.Equal(150D, h.Form.NumericUpDownThresholdCH1.Value)
+        Assert.Equal({100, 150}, {h.Board.BinarizeCH0.Threshold, h.Board.BinarizeCH1.Threshold})
         Assert.Equal(1, h.Form.ComboBoxBinarize.SelectedIndex)
     End Sub
 
@@ -102,7 +103,10 @@ Public Class BoardTests
     <Fact>
     Public Sub TriggerAndExposureReachTheBoard()
         Using h As New Harness(SampleIni)
+            Dim watch = Diagnostics.Stopwatch.StartNew()
             h.Form.ComboBoxTrigger.SelectedIndex = 2
+            ' One write, then one 350 ms wait for the camera to settle.
+            Assert.InRange(watch.ElapsedMilliseconds, 350, 699)
             h.Form.NumericUpDownExposure.Value = 2500
             Assert.Equal(2, h.Board.Trigger)
             Assert.Equal(2500, h.Board.ExposureTime)
@@ -134,11 +138,11 @@ Public Class BoardTests
             Assert.Equal({1, 255}, {h.Board.BinarizeCH1.Mode, h.Board.BinarizeCH1.Threshold})
             h.Form.ButtonGrabOne.PerformClick()
             Assert.Equal({CByte(255)}, Levels(h.Form.CFviImageViewCH0BIN))
-            ' Changing the mode writes CH0's settings, threshold included, to both channels.
+            ' Changing the mode writes it to both channels; each keeps its own threshold.
             h.Form.ComboBoxBinarize.SelectedIndex = 2
-            Assert.Equal(0, h.Board.BinarizeCH1.Threshold)
+            Assert.Equal({0, 255}, {h.Board.BinarizeCH0.Threshold, h.Board.BinarizeCH1.Threshold})
             h.Form.ButtonGrabOne.PerformClick()
-            Assert.Equal({CByte(255)}, Levels(h.Form.CFviImageViewCH1BIN))
+            Assert.Equal({CByte(255)}, Levels(h.Form.CFviImageViewCH0BIN))
             h.Form.ComboBoxBinarize.SelectedIndex = 0
             Assert.Equal({0, 0}, {h.Board.BinarizeCH0.Mode, h.Board.BinarizeCH1.Mode})
         End Using
@@ -152,6 +156,16 @@ Public Class BoardTests
             h.Form.ButtonReLoadIni.PerformClick()
             AssertFreeRunStopped(h)
             AssertShowsOtherIni(h)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancellingReloadKeepsTheWindowAndTheBoard()
+        Using h As New Harness(SampleIni)
+            h.IniPath = Nothing
+            h.Form.ButtonReLoadIni.PerformClick()
+            Assert.False(h.Form.IsDisposed)
+            Assert.True(h.Board.IsOpen)
         End Using
     End Sub
 
