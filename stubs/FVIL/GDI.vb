@@ -117,8 +117,8 @@ Namespace FVIL.GDI
         Public Property Top As Double
     End Class
 
-    ' The A-scope overlay; the image view draws it when Enable and Active are both set.
-    Public Class CFviDrawAscope
+    ' What every overlay holds; the image view draws the A-scope when Enable and Active are both set.
+    Public Class CFviDrawOverlay
         Public Property Active As Boolean
         Public Property AllocateOption As Byte
         Public Property DenyDisposeBody As Boolean
@@ -126,52 +126,32 @@ Namespace FVIL.GDI
         Public Property ErrorCode As Integer
         Public Property Scaling As Boolean
         Public Property ScalingMode As ScalingMode
+    End Class
+
+    Public Class CFviDrawAscope
+        Inherits CFviDrawOverlay
     End Class
 
     Public Class CFviDrawGrid
-        Public Property Active As Boolean
-        Public Property AllocateOption As Byte
-        Public Property DenyDisposeBody As Boolean
-        Public Property Enable As Boolean
-        Public Property ErrorCode As Integer
-        Public Property Scaling As Boolean
-        Public Property ScalingMode As ScalingMode
+        Inherits CFviDrawOverlay
     End Class
 
     Public Class CFviDrawProcarea
-        Public Property Active As Boolean
-        Public Property AllocateOption As Byte
-        Public Property DenyDisposeBody As Boolean
-        Public Property Enable As Boolean
-        Public Property ErrorCode As Integer
-        Public Property Scaling As Boolean
-        Public Property ScalingMode As ScalingMode
+        Inherits CFviDrawOverlay
     End Class
 
     Public Class CFviDrawPatternModify
-        Public Property Active As Boolean
-        Public Property AllocateOption As Byte
+        Inherits CFviDrawOverlay
         Public Property ColorEssential As Color
         Public Property ColorMask As Color
-        Public Property DenyDisposeBody As Boolean
-        Public Property Enable As Boolean
-        Public Property ErrorCode As Integer
         Public Property MaskBit As Data.Pattern.MaskBit
         Public Property MaskCursorMode As MaskCursorMode
         Public Property MaskCursorSize As Size
-        Public Property Scaling As Boolean
-        Public Property ScalingMode As ScalingMode
     End Class
 
     Public Class CFviDrawPatternRegist
-        Public Property Active As Boolean
-        Public Property AllocateOption As Byte
+        Inherits CFviDrawOverlay
         Public Property CenterMark As CFviGdiPoint
-        Public Property DenyDisposeBody As Boolean
-        Public Property Enable As Boolean
-        Public Property ErrorCode As Integer
         Public Property RegistRect As CFviGdiRectangle
-        Public Property Scaling As Boolean
-        Public Property ScalingMode As ScalingMode
     End Class
 End Namespace
