@@ -73,7 +73,6 @@ Public Class Form_FVC05_2CHSAMPLE
 #End Region
 #Region "カメラ"
     Private Sub fnSetIniFile()
-        Dim frmIniFile As New Form_BROWSEINI
         m_strIniFilePath = ""
         If Form_BROWSEINI.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             m_strIniFilePath = Form_BROWSEINI.strIniFilePath
