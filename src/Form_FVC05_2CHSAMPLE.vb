@@ -388,13 +388,10 @@ Public Class Form_FVC05_2CHSAMPLE
                 Return
             End If
             Dim intPos As Integer
-            ' Together with the next line this leaves intPos at the index of the last dot, so each
-            ' suffix goes just before the extension. For example, "C:\a\img.bmp" has length 12 and
-            ' its dot at 8, so 12 - 8 = 4, then 12 - 4 = 8, giving "C:\a\img_0Ch.bmp". With no
-            ' dot, LastIndexOfAny returns -1, intPos ends at -1, and Insert throws, which the
-            ' general handler below reports.
-            intPos = frmDlg.FileName.Length - frmDlg.FileName.LastIndexOfAny(".")
-            intPos = frmDlg.FileName.Length - intPos
+            ' The index of the last dot, so each suffix goes just before the extension: "C:\a\img.bmp"
+            ' gives "C:\a\img_0Ch.bmp". With no dot, LastIndexOfAny returns -1 and Insert throws,
+            ' which the general handler below reports.
+            intPos = frmDlg.FileName.LastIndexOfAny(".")
             ' Only the images filled by the current binarize mode are saved. Each one goes to its
             ' own file with a channel suffix.
             If Me.ComboBoxBinarize.SelectedIndex = 0 Or Me.ComboBoxBinarize.SelectedIndex = 2 Then
