@@ -476,11 +476,10 @@ Public Class Form_FVC05_2CHSAMPLE
 
 #Region "オーバーレイ（Ascope）"
     Private Sub CheckBoxAScope_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxAscope.CheckedChanged
-        ' Unchecked is 0 and Checked is 1. An Indeterminate state (2) would also count as on.
-        Dim _checkstate = CInt(Me.CheckBoxAscope.CheckState)
+        ' An Indeterminate state would also count as on.
         ' Enable and Active are both set on all four views so the overlay shows the same way
         ' everywhere.
-        If _checkstate Then
+        If Me.CheckBoxAscope.CheckState <> CheckState.Unchecked Then
             CFviImageViewCH0.Display.OverlayAscope.Enable = True
             CFviImageViewCH0.Display.OverlayAscope.Active = True
             CFviImageViewCH1.Display.OverlayAscope.Enable = True
