@@ -1,6 +1,6 @@
 Imports FVIL
 
-' The camera jobs, from the program's start through the board stand-in.
+' The camera settings and grabs, from the program's start through the board stand-in.
 Public Class BoardTests
     Friend Shared ReadOnly SampleIni As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FVC05.ini")
 

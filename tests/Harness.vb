@@ -8,7 +8,7 @@ Imports System.Reflection
 Friend Class Harness
     Implements IDisposable
 
-    Public AcceptLicence As Boolean = True
+    Public AcceptLicence As Boolean
     Public IniPath As String
     Public SavePath As String
     Public ReadOnly Messages As New List(Of String)

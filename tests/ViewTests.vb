@@ -1,6 +1,6 @@
 Imports FVIL.Forms
 
-' The image view jobs: zoom, A-scope and saving, after a grab from the program's start.
+' The image views: zoom, A-scope and saving, after a grab from the program's start.
 Public Class ViewTests
     Private Shared Function Views(h As Harness) As CFviImageView()
         Return {h.Form.CFviImageViewCH0, h.Form.CFviImageViewCH1, h.Form.CFviImageViewCH0BIN, h.Form.CFviImageViewCH1BIN}
